@@ -56,35 +56,18 @@ Public Class LissajousFormTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub HorizontalFrequencyRedrawsTheFigure()
+    ' One case per group of the window: hf2 gives x = sin 2t, y = sin t, through (1, 0.707);
+    ' vf2 gives x = sin t, y = sin 2t, through (0.707, 1); 90 degrees (gr3) gives the unit
+    ' circle, through (0.866, 0.5). None of them passes the diagonal's (0.5, 0.5).
+    <Theory>
+    <InlineData("hf2", 1.0, 0.7071)>
+    <InlineData("vf2", 0.7071, 1.0)>
+    <InlineData("gr3", 0.866, 0.5)>
+    Public Sub ChoosingAValueRedrawsTheFigure(ByVal button As String, ByVal x As Double, ByVal y As Double)
         Using f As Global.Lissajous.LissajousForm = Shown()
-            f.hf2.PerformClick()
-            ' x = sin 2t, y = sin t: at t = pi/4 the point (1, 0.707); the diagonal is gone.
+            DirectCast(f.Controls.Find(button, True)(0), System.Windows.Forms.RadioButton).PerformClick()
             Dim b As Bitmap = Canvas(f)
-            Assert.True(Near(b, f, 1.0, 0.7071, Gray))
-            Assert.False(Near(b, f, 0.5, 0.5, Gray))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub VerticalFrequencyRedrawsTheFigure()
-        Using f As Global.Lissajous.LissajousForm = Shown()
-            f.vf2.PerformClick()
-            ' x = sin t, y = sin 2t: at t = pi/4 the point (0.707, 1).
-            Dim b As Bitmap = Canvas(f)
-            Assert.True(Near(b, f, 0.7071, 1.0, Gray))
-            Assert.False(Near(b, f, 0.5, 0.5, Gray))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub PhaseRedrawsTheFigure()
-        Using f As Global.Lissajous.LissajousForm = Shown()
-            f.gr3.PerformClick()
-            ' 90 degrees makes the unit circle: (0.866, 0.5) lies on it.
-            Dim b As Bitmap = Canvas(f)
-            Assert.True(Near(b, f, 0.866, 0.5, Gray))
+            Assert.True(Near(b, f, x, y, Gray))
             Assert.False(Near(b, f, 0.5, 0.5, Gray))
         End Using
     End Sub
