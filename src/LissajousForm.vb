@@ -93,7 +93,8 @@ Partial Public Class LissajousForm
         vf1.Checked = True
         gr1.Checked = True
         Button2.Enabled = False
-        ' The handler is attached once here. Start and Stop only toggle Enabled.
+        ' The handler is attached once here, and runs on the window's thread. Start and Stop only toggle Enabled.
+        t.SynchronizingObject = Me
         AddHandler t.Elapsed, AddressOf TimerFired
     End Sub
     Public Sub TimerFired(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs)

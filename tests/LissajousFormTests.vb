@@ -80,7 +80,16 @@ Public Class LissajousFormTests
             Assert.True(f.Button2.Enabled)
             Dim first As List(Of Point) = BluePixels(Canvas(f))
             Assert.NotEmpty(first)
-            System.Threading.Thread.Sleep(550)
+            Dim threads As New List(Of Integer)
+            AddHandler f.doek.Invalidated, Sub(s, e) threads.Add(System.Threading.Thread.CurrentThread.ManagedThreadId)
+            ' The window's own thread takes the ticks from its message loop, as Application.Run would.
+            Dim until As Date = Date.Now.AddMilliseconds(550)
+            While Date.Now < until
+                System.Windows.Forms.Application.DoEvents()
+                System.Threading.Thread.Sleep(10)
+            End While
+            Assert.NotEmpty(threads)
+            Assert.All(threads, Sub(id) Assert.Equal(System.Threading.Thread.CurrentThread.ManagedThreadId, id))
             Dim later As List(Of Point) = BluePixels(Canvas(f))
             Assert.NotEmpty(later)
             ' The dot starts at point 0, the origin, and has moved up the diagonal since.
