@@ -9,6 +9,7 @@ Partial Public Class LissajousForm
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
+            t.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
