@@ -60,7 +60,7 @@ Partial Public Class LissajousForm
         Next i
         If t.Enabled Then
             ' Shifts by half the 0.1 size to centre the dot on the point.
-            gr.FillEllipse(Brushes.Blue, punten(loper).Xval - Convert.ToSingle(0.05), punten(loper).Yval - Convert.ToSingle(0.05), 0.1F, 0.1F)
+            gr.FillEllipse(Brushes.Blue, punten(loper).Xval - 0.05F, punten(loper).Yval - 0.05F, 0.1F, 0.1F)
         End If
         pen1.Dispose()
         pen2.Dispose()
