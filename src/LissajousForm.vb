@@ -83,7 +83,7 @@ Partial Public Class LissajousForm
         doek.Invalidate()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LissajousForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Voer hier eventuele initialisaties uit
         'Kleur van het witte doek aanpassen
         doek.BackColor = Color.White
